@@ -1,0 +1,6 @@
+Public Class Form4
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
+        Me.Visible = False
+        Form2.Visible = True
+    End Sub
+End Class
