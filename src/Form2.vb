@@ -10,12 +10,12 @@ Public Class Form2
         RadioButton1.Checked = False
         RadioButton2.Checked = False
         Dim rng As New System.Random
-        ' Draws a value from 1 to 28, which is used directly as the ImageList1 index.
-        number1 = rng.Next(28) + 1
+        ' Draws a value from 0 to 29, which is used directly as the ImageList1 index.
+        number1 = rng.Next(30)
         a = number1
         PictureBox12.Image = ImageList1.Images(a)
         PictureBox12.Image = ImageList1.Images(number1)
-        ' Category bands: 1–9 is N, 10–20 is Q, 21–26 is R, 27–29 is Z.
+        ' Category bands: 0–9 is N, 10–20 is Q, 21–26 is R, 27–29 is Z.
         If number1 < 10 Then
             Label5.Text = "N"
         ElseIf number1 > 9 And number1 < 21 Then

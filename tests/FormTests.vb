@@ -38,16 +38,19 @@ Public Class FormTests
     <Fact>
     Public Sub NextExampleShowsImageNumber1AndItsBand()
         Dim f = Shown()
-        For k = 1 To 60
+        Dim seen As New HashSet(Of Integer)
+        For k = 1 To 3000
+            If seen.Count = 30 Then Exit For
             f.Label1.Text = "Rétt"
             f.RadioButton2.Checked = True
             f.Button6.PerformClick()
-            Assert.InRange(f.number1, 1, 28)
+            seen.Add(f.number1)
             Assert.True(SameImage(f.ImageList1.Images(f.number1), f.PictureBox12.Image))
             Assert.Equal(Band(f.number1), f.Label5.Text)
             Assert.Equal("", f.Label1.Text)
             Assert.False(f.RadioButton1.Checked Or f.RadioButton2.Checked)
         Next
+        Assert.Equal(30, seen.Count)
         f.Dispose()
     End Sub
 
