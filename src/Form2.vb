@@ -1,7 +1,6 @@
 Public Class Form2
     Public rng As Random = New Random
     Public number1 As Integer
-    Public a As Integer
     Private Sub Form2_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
     End Sub
@@ -12,8 +11,6 @@ Public Class Form2
         Dim rng As New System.Random
         ' Draws a value from 0 to 29, which is used directly as the ImageList1 index.
         number1 = rng.Next(30)
-        a = number1
-        PictureBox12.Image = ImageList1.Images(a)
         PictureBox12.Image = ImageList1.Images(number1)
         ' Category bands: 0–9 is N, 10–20 is Q, 21–26 is R, 27–29 is Z.
         If number1 < 10 Then

@@ -1,5 +1,5 @@
 Public Class FormTests
-    ' Label5's band for an ImageList1 index, as the issue gives it.
+    ' Label5's band for an ImageList1 index, as Form2.vb's comment gives it.
     Private Shared Function Band(i As Integer) As String
         If i < 10 Then Return "N"
         If i < 21 Then Return "Q"
